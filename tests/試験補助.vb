@@ -1,0 +1,116 @@
+'==========================================================================
+' 試験の補助：フォームを STA スレッドで動かし、データを一時フォルダへ向け、
+' 　モーダル画面とメッセージには Timer から答える
+'==========================================================================
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Friend Module 試験補助
+
+    ' 答えを待つ画面（先頭から順に答える）
+    Private ReadOnly 応答待ち As New List(Of Timer)
+    ' 表示されたメッセージの本文
+    Friend ReadOnly 表示メッセージ As New List(Of String)
+
+    ''' <summary>
+    ''' データを新しい一時フォルダへ向け、本体を STA スレッドで実行する
+    ''' </summary>
+    Friend Sub 実行(本体 As Action, Optional 登録 As String = Nothing, Optional 条件 As String = Nothing, Optional グループ As String = Nothing)
+        DataPath = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & "\"
+        TourokuFile = DataPath & "Registration.txt"
+        JoukenFile = DataPath & "Conditions.txt"
+        GroupFile = DataPath & "GroupData.txt"
+        Directory.CreateDirectory(DataPath)
+        If 登録 IsNot Nothing Then File.WriteAllText(TourokuFile, 登録, Text.Encoding.Default)
+        If 条件 IsNot Nothing Then File.WriteAllText(JoukenFile, 条件, Text.Encoding.Default)
+        If グループ IsNot Nothing Then File.WriteAllText(GroupFile, グループ, Text.Encoding.Default)
+        応答待ち.Clear()
+        表示メッセージ.Clear()
+        Dim 例外 As Exception = Nothing
+        Dim スレッド As New Threading.Thread(
+            Sub()
+                Try
+                    本体()
+                Catch ex As Exception
+                    例外 = ex
+                End Try
+            End Sub)
+        スレッド.SetApartmentState(Threading.ApartmentState.STA)
+        スレッド.Start()
+        スレッド.Join()
+        If 例外 IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(例外).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' メニューを起動時と同じく表示する（既定のインスタンス）
+    ''' </summary>
+    Friend Function メニュー() As F_メニュー
+        メニュー = ShuffleData.My.MyProject.Forms.F_メニュー
+        メニュー.Show()
+    End Function
+
+    ''' <summary>
+    ''' 次に開く画面（フォーム名、メッセージは "MsgBox"）が表示されたら操作を行う
+    ''' </summary>
+    Friend Sub 応答(Of T As Form)(画面名 As String, 操作 As Action(Of T))
+        Dim タイマー As New Timer With {.Interval = 50}
+        AddHandler タイマー.Tick,
+            Sub()
+                If 応答待ち(0) IsNot タイマー Then Exit Sub
+                Dim 画面 = Application.OpenForms.Cast(Of Form).LastOrDefault(
+                    Function(f) f.Visible AndAlso If(画面名 = "MsgBox", f.GetType().Name = "MessageBoxForm", f.Name = 画面名))
+                If 画面 Is Nothing Then Exit Sub
+                タイマー.Stop()
+                応答待ち.RemoveAt(0)
+                操作(画面)
+            End Sub
+        応答待ち.Add(タイマー)
+        タイマー.Start()
+    End Sub
+
+    ''' <summary>
+    ''' 次のメッセージに答える（本文を記録する）
+    ''' </summary>
+    Friend Sub メッセージ応答(Optional 答え As DialogResult = DialogResult.OK)
+        応答(Of Form)("MsgBox",
+            Sub(f)
+                表示メッセージ.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                f.DialogResult = 答え
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' メニューのボタンで画面を開き、表示されたら操作してから閉じる
+    ''' </summary>
+    Friend Sub メニューから開く(Of T As Form)(ボタン名 As String, 操作 As Action(Of T))
+        Dim 画面名 = GetType(T).Name
+        応答(Of T)(画面名,
+            Sub(f)
+                操作(f)
+                f.Close()
+            End Sub)
+        ボタン(メニュー(), ボタン名).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' 画面上のボタンを名前で探す
+    ''' </summary>
+    Friend Function ボタン(画面 As Control, 名前 As String) As Button
+        Return 画面.Controls.Find(名前, True).Single()
+    End Function
+
+    ''' <summary>
+    ''' 標準出力への書き出しを取り込む
+    ''' </summary>
+    Friend Function 標準出力(本体 As Action) As String
+        Dim 元 = Console.Out
+        Dim 書込 As New StringWriter
+        Console.SetOut(書込)
+        Try
+            本体()
+        Finally
+            Console.SetOut(元)
+        End Try
+        Return 書込.ToString()
+    End Function
+
+End Module
