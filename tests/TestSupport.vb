@@ -35,8 +35,10 @@ Friend Module 試験補助
                 End Try
             End Sub)
         スレッド.SetApartmentState(Threading.ApartmentState.STA)
+        ' 答えの無いモーダル画面で止まったままにしない
+        スレッド.IsBackground = True
         スレッド.Start()
-        スレッド.Join()
+        If Not スレッド.Join(60000) Then Throw New TimeoutException("画面が閉じられないまま")
         If 例外 IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(例外).Throw()
     End Sub
 
@@ -49,7 +51,7 @@ Friend Module 試験補助
     End Function
 
     ''' <summary>
-    ''' 次に開く画面（フォーム名、メッセージは "MsgBox"）が表示されたら操作を行う
+    ''' 次に開く画面（フォーム名か型名）が表示されたら操作を行う
     ''' </summary>
     Friend Sub 応答(Of T As Form)(画面名 As String, 操作 As Action(Of T))
         Dim タイマー As New Timer With {.Interval = 50}
@@ -57,7 +59,7 @@ Friend Module 試験補助
             Sub()
                 If 応答待ち(0) IsNot タイマー Then Exit Sub
                 Dim 画面 = Application.OpenForms.Cast(Of Form).LastOrDefault(
-                    Function(f) f.Visible AndAlso If(画面名 = "MsgBox", f.GetType().Name = "MessageBoxForm", f.Name = 画面名))
+                    Function(f) f.Visible AndAlso (f.Name = 画面名 OrElse f.GetType().Name = 画面名))
                 If 画面 Is Nothing Then Exit Sub
                 タイマー.Stop()
                 応答待ち.RemoveAt(0)
@@ -71,7 +73,7 @@ Friend Module 試験補助
     ''' 次のメッセージに答える（本文を記録する）
     ''' </summary>
     Friend Sub メッセージ応答(Optional 答え As DialogResult = DialogResult.OK)
-        応答(Of Form)("MsgBox",
+        応答(Of Form)("MessageBoxForm",
             Sub(f)
                 表示メッセージ.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
                 f.DialogResult = 答え
@@ -79,11 +81,40 @@ Friend Module 試験補助
     End Sub
 
     ''' <summary>
+    ''' 次の保存ダイアログでファイル名を入れて保存を押す
+    ''' </summary>
+    Friend Sub 保存応答(ファイル As String)
+        応答(Of Form)("DialogForm",
+            Sub(f)
+                Dim 項目 = Function(名前 As String) GetType(FileDialog).GetField(名前, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(SaveFD)
+                CType(項目("fileNameComboBox"), ComboBox).Text = ファイル
+                CType(項目("openSaveButton"), Button).PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' 次の表示選択で選択肢を選んで決定する
+    ''' </summary>
+    Friend Sub 表示選択応答(選択肢 As String)
+        応答(Of F_表示選択)("F_表示選択",
+            Sub(f)
+                CType(f.Controls(選択肢), RadioButton).Checked = True
+                f.Bt_決定.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' 非公開のイベント処理を呼ぶ
+    ''' </summary>
+    Friend Sub 処理呼出(画面 As Form, 名前 As String, ParamArray 引数() As Object)
+        画面.GetType().GetMethod(名前, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(画面, 引数)
+    End Sub
+
+    ''' <summary>
     ''' メニューのボタンで画面を開き、表示されたら操作してから閉じる
     ''' </summary>
     Friend Sub メニューから開く(Of T As Form)(ボタン名 As String, 操作 As Action(Of T))
-        Dim 画面名 = GetType(T).Name
-        応答(Of T)(画面名,
+        応答(Of T)(GetType(T).Name,
             Sub(f)
                 操作(f)
                 f.Close()

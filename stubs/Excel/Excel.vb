@@ -72,7 +72,7 @@ End Class
 ''' </summary>
 Public Class Worksheet
 
-    ' 値の入ったセル（行・列は1から）
+    ' 値を格納したセル（行・列は1から）
     Private ReadOnly Cells As New Dictionary(Of (Row As Integer, Col As Integer), Object)
 
     ''' <summary>
@@ -89,18 +89,14 @@ Public Class Worksheet
     End Property
 
     ''' <summary>
-    ''' セルに値を格納する（空の値はセルを空にする）
+    ''' セルに値を格納する
     ''' </summary>
     Friend Sub SetCell(Row As Integer, Col As Integer, Value As Object)
-        If Value Is Nothing OrElse Value.ToString() = "" Then
-            Cells.Remove((Row, Col))
-        Else
-            Cells((Row, Col)) = Value
-        End If
+        Cells((Row, Col)) = Value
     End Sub
 
     ''' <summary>
-    ''' 使用範囲の各行を、セルをカンマでつないで書き出す
+    ''' 値を格納したセルを含む範囲の各行を、セルをカンマでつないで書き出す
     ''' </summary>
     Friend Sub WriteUsedRows(Out As System.IO.TextWriter)
         If Cells.Count = 0 Then Exit Sub

@@ -1,0 +1,162 @@
+Public Class F_順番のみ試験
+
+    Private Shared Function 元(f As F_順番のみ, 行 As Integer) As TextBox
+        Return f.Panel_中央.Controls("Text_元_" & Format(行, "00"))
+    End Function
+
+    Private Shared Function 元一覧(f As F_順番のみ) As String()
+        Return Enumerable.Range(1, f.NumUD_コントロール数.Value - 1).Select(Function(n) 元(f, n).Text).ToArray()
+    End Function
+
+    Private Shared Function シャッフル一覧(f As F_順番のみ) As String()
+        Return Enumerable.Range(1, f.NumUD_コントロール数.Value - 1).Select(Function(n) f.Panel_中央.Controls("Text_シャッフル_" & Format(n, "00")).Text).ToArray()
+    End Function
+
+    ' 最後の空行へ1件ずつ入力する
+    Private Shared Sub 入力(f As F_順番のみ, ParamArray 値() As String)
+        For Each v In 値
+            元(f, f.NumUD_コントロール数.Value - 1).Text = v
+        Next
+    End Sub
+
+    Private Shared Sub 順番のみで(操作 As Action(Of F_順番のみ), Optional 登録 As String = Nothing)
+        実行(Sub() メニューから開く("Bt_入れ替えのみ", 操作), 登録)
+    End Sub
+
+    <Fact>
+    Public Sub 行入力で行が増え空にすると空行を詰め上下キーで移動する()
+        順番のみで(Sub(f)
+                      入力(f, "a", "b", "c")
+                      Assert.Equal({"a", "b", "c", ""}, 元一覧(f))
+                      ' 途中の行を空にしても行は残る
+                      元(f, 2).Text = ""
+                      Assert.Equal({"a", "", "c", ""}, 元一覧(f))
+                      ' 最後の入力行を空にすると、続く空行もまとめて詰め、空行は最後の1行だけ
+                      元(f, 3).Text = ""
+                      Assert.Equal({"a", ""}, 元一覧(f))
+                      Assert.Null(元(f, 3))
+                      処理呼出(f, "Text_元_KeyDown", 元(f, 1), New KeyEventArgs(Keys.Down))
+                      Assert.True(元(f, 2).Focused)
+                      ' 最後の行より下は無いので動かない
+                      処理呼出(f, "Text_元_KeyDown", 元(f, 2), New KeyEventArgs(Keys.Down))
+                      Assert.True(元(f, 2).Focused)
+                      処理呼出(f, "Text_元_KeyDown", 元(f, 2), New KeyEventArgs(Keys.Up))
+                      Assert.True(元(f, 1).Focused)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub 一括指定は行を1行1件で見せ編集した行を反映し空なら注意する()
+        順番のみで(Sub(f)
+                      入力(f, "a", "b")
+                      応答(Of F_一括入力)("F_一括入力",
+                          Sub(g)
+                              ' Mono の RichTextBox は末尾に改行を付けて返す
+                              Assert.Equal("a" & vbLf & "b", g.RT_入力.Text.TrimEnd(vbLf))
+                              g.RT_入力.Text = ""
+                              メッセージ応答()
+                              g.Bt_反映.PerformClick()
+                              g.RT_入力.Text = "x" & vbLf & "y" & vbLf & "z"
+                              g.Bt_反映.PerformClick()
+                          End Sub)
+                      ボタン(f, "Bt_一括指定").PerformClick()
+                      Assert.Equal({"反映させるデータを登録してください"}, 表示メッセージ)
+                      Assert.Equal({"x", "y", "z", ""}, 元一覧(f))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub 登録値から指定はチェックした名称を行に追加する()
+        順番のみで(Sub(f)
+                      入力(f, "a")
+                      応答(Of F_登録一覧から入力)("F_登録一覧から入力",
+                          Sub(g)
+                              g.DGV_登録済み一覧.Rows(0).Cells(0).Value = True
+                              g.DGV_登録済み一覧.Rows(2).Cells(0).Value = True
+                              g.Bt_反映.PerformClick()
+                          End Sub)
+                      ボタン(f, "Bt_登録値から").PerformClick()
+                      Assert.Equal({"a", "りんご", "ぶどう", ""}, 元一覧(f))
+                  End Sub, 登録:="りんご,赤,,,," & vbCrLf & "みかん,橙,,,," & vbCrLf & "ぶどう,紫,,,," & vbCrLf)
+    End Sub
+
+    <Fact>
+    Public Sub シャッフルは並べ替えた順を右の列に入れ2件未満なら注意する()
+        順番のみで(Sub(f)
+                      入力(f, "a")
+                      メッセージ応答()
+                      ボタン(f, "Bt_シャッフル").PerformClick()
+                      Assert.Equal({"シャッフルを行うには2件以上のデータが必要です"}, 表示メッセージ)
+                      Assert.Equal({"", ""}, シャッフル一覧(f))
+                      入力(f, "b", "c")
+                      ボタン(f, "Bt_シャッフル").PerformClick()
+                      Dim 結果 = シャッフル一覧(f)
+                      Assert.Equal({"a", "b", "c"}, 結果.Take(3).OrderBy(Function(s) s))
+                      Assert.Equal("", 結果(3))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub 一括クリアははいで全ての行を消しいいえで残す()
+        順番のみで(Sub(f)
+                      入力(f, "a", "b")
+                      メッセージ応答(DialogResult.No)
+                      ボタン(f, "Bt_クリア").PerformClick()
+                      Assert.Equal({"a", "b", ""}, 元一覧(f))
+                      メッセージ応答(DialogResult.Yes)
+                      ボタン(f, "Bt_クリア").PerformClick()
+                      Assert.Equal({""}, 元一覧(f))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub テキストで表示は選択に応じた文字列をメモ帳へ送ろうとする()
+        順番のみで(Sub(f)
+                      入力(f, "a")
+                      メッセージ応答()
+                      ボタン(f, "Bt_テキストで表示").PerformClick()
+                      Assert.Equal({"テキスト表示するには2件以上のデータが必要です"}, 表示メッセージ)
+                      入力(f, "b")
+                      ボタン(f, "Bt_シャッフル").PerformClick()
+                      Dim s = シャッフル一覧(f)
+                      For Each 組 In {("OP_両方", "a," & s(0) & vbLf & "b," & s(1) & vbLf), ("OP_片方", s(0) & vbLf & s(1) & vbLf)}
+                          Str2 = ""
+                          表示選択応答(組.Item1)
+                          ' メモ帳は別のプログラムで、Mono では起動できない
+                          Assert.ThrowsAny(Of Exception)(Sub() ボタン(f, "Bt_テキストで表示").PerformClick())
+                          Assert.Equal(組.Item2, Str2)
+                      Next
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Excelで表示は入力した件数の行を選択に応じてシートへ渡す()
+        順番のみで(Sub(f)
+                      入力(f, "a", "b", "c")
+                      ボタン(f, "Bt_シャッフル").PerformClick()
+                      Dim s = シャッフル一覧(f)
+                      表示選択応答("OP_両方")
+                      Assert.Equal($"a,{s(0)}{vbLf}b,{s(1)}{vbLf}c,{s(2)}{vbLf}",
+                                   標準出力(Sub() ボタン(f, "Bt_Excelで表示").PerformClick()))
+                      表示選択応答("OP_片方")
+                      Assert.Equal($"{s(0)},{vbLf}{s(1)},{vbLf}{s(2)},{vbLf}",
+                                   標準出力(Sub() ボタン(f, "Bt_Excelで表示").PerformClick()))
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub 画像として取得はパネルを画像に保存して開こうとする()
+        順番のみで(Sub(f)
+                      入力(f, "a", "b")
+                      Dim ファイル = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".png")
+                      保存応答(ファイル)
+                      ' 画像を開くのは別のプログラムで、Mono では開けない
+                      Assert.IsType(Of ComponentModel.Win32Exception)(Record.Exception(Sub() ボタン(f, "Bt_キャプチャ").PerformClick()))
+                      Using 画像 As New Drawing.Bitmap(ファイル)
+                          ' ドッキングを外したパネルの幅（デザイナーの幅）
+                          Assert.Equal(464, 画像.Width)
+                      End Using
+                  End Sub)
+    End Sub
+
+End Class
