@@ -350,14 +350,12 @@ Public Class F_順番のみ
             Exit Sub
         End If
 
-        On Error GoTo 0                      ' エラートラップ無効
-
         F_表示選択.ShowDialog()
 
         If EndFG Then
 
             ' 指定された数の1/2を取得( - 1は、最後に必ず空欄ができるため)
-            I = Panel_中央.Controls.Count / 2 - 1
+            I = (Panel_中央.Controls.Count - 1) / 2 - 1
             ReDim ExcelData(I - 1, 1)
 
             For Cnt As Integer = 1 To I
