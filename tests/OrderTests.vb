@@ -152,7 +152,7 @@ Public Class F_順番のみ試験
                       保存応答(ファイル)
                       ' 画像を開くのは別のプログラムで、Mono では開けない
                       Assert.IsType(Of ComponentModel.Win32Exception)(Record.Exception(Sub() ボタン(f, "Bt_キャプチャ").PerformClick()))
-                      Using 画像 As New Drawing.Bitmap(ファイル)
+                      Using 画像 As New Bitmap(ファイル)
                           ' ドッキングを外したパネルの幅（デザイナーの幅）
                           Assert.Equal(464, 画像.Width)
                       End Using

@@ -38,7 +38,7 @@ Friend Module 試験補助
         ' 答えの無いモーダル画面で止まったままにしない
         スレッド.IsBackground = True
         スレッド.Start()
-        If Not スレッド.Join(60000) Then Throw New TimeoutException("画面が閉じられないまま")
+        If Not スレッド.Join(20000) Then Throw New TimeoutException("画面が閉じられないまま")
         If 例外 IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(例外).Throw()
     End Sub
 
