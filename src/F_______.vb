@@ -30,7 +30,7 @@ Public Class F_グループ分け
             FLG = True
         End If
         If FLG = False Then
-            TempBox = Split(Text_対象一覧.Text, vbCrLf)
+            TempBox = Text_対象一覧.Lines
             ' 最終行が改行のみの場合、末を削る
             If TempBox(UBound(TempBox)) = "" Then
                 ReDim Preserve TempBox(UBound(TempBox) - 1)
@@ -230,7 +230,7 @@ Public Class F_グループ分け
         '===============================================================================
         I = Panel_結果.Controls.Count
 
-        If I < 6 Then
+        If I < 5 Then
             MsgBox("テキスト表示するには2件以上のデータが必要です", MsgBoxStyle.Exclamation, "【注意】")
             Text_対象一覧.Select()
             Exit Sub
