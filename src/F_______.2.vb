@@ -46,16 +46,17 @@ Public Class F_条件項目設定
 
             ' Takes the number from the last character of the name, so it only works for items 1
             ' to 5. Example: Check_条件項目3 gives I = 4, which enables check 4 and panel 3.
+            ' Check_条件項目5 has no next check but still enables panel 5.
             I = CDbl(Mid(Check1.Name, Len(Check1.Name))) + 1
 
 
             If I <> 6 Then
                 Check2 = Me.Controls("Check_条件項目" & I)
                 Check2.Enabled = True
-
-                Panel1 = Me.Controls("Panel_項目" & I - 1)
-                Panel1.Enabled = True
             End If
+
+            Panel1 = Me.Controls("Panel_項目" & I - 1)
+            Panel1.Enabled = True
 
         Else
 
