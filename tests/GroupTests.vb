@@ -174,14 +174,8 @@ Public Class F_グループ分け試験
     Public Sub 画像として取得は結果のパネルを画像に保存して開こうとする()
         グループ分けで(Sub(f)
                           シャッフル(f, "a" & vbLf & "b" & vbLf, 2)
-                          Dim ファイル = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".png")
-                          保存応答(ファイル)
-                          ' 画像を開くのは別のプログラムで、Mono では開けない
-                          Assert.IsType(Of ComponentModel.Win32Exception)(Record.Exception(Sub() ボタン(f, "Bt_キャプチャ").PerformClick()))
-                          Using 画像 As New Bitmap(ファイル)
-                              ' ドッキングを外したパネルの幅（デザイナーの幅）
-                              Assert.Equal(405, 画像.Width)
-                          End Using
+                          ' ドッキングを外したパネルの幅（デザイナーの幅）の画像になる
+                          画像として取得を確かめる(f, 405)
                       End Sub)
     End Sub
 

@@ -148,14 +148,8 @@ Public Class F_順番のみ試験
     Public Sub 画像として取得はパネルを画像に保存して開こうとする()
         順番のみで(Sub(f)
                       入力(f, "a", "b")
-                      Dim ファイル = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".png")
-                      保存応答(ファイル)
-                      ' 画像を開くのは別のプログラムで、Mono では開けない
-                      Assert.IsType(Of ComponentModel.Win32Exception)(Record.Exception(Sub() ボタン(f, "Bt_キャプチャ").PerformClick()))
-                      Using 画像 As New Bitmap(ファイル)
-                          ' ドッキングを外したパネルの幅（デザイナーの幅）
-                          Assert.Equal(464, 画像.Width)
-                      End Using
+                      ' ドッキングを外したパネルの幅（デザイナーの幅）の画像になる
+                      画像として取得を確かめる(f, 464)
                   End Sub)
     End Sub
 

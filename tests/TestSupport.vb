@@ -130,6 +130,18 @@ Friend Module 試験補助
     End Function
 
     ''' <summary>
+    ''' 画像として取得で保存した画像の幅を確かめる（開くのは別のプログラムで、Mono では開けない）
+    ''' </summary>
+    Friend Sub 画像として取得を確かめる(画面 As Form, 幅 As Integer)
+        Dim ファイル = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".png")
+        保存応答(ファイル)
+        Assert.IsType(Of ComponentModel.Win32Exception)(Record.Exception(Sub() ボタン(画面, "Bt_キャプチャ").PerformClick()))
+        Using 画像 As New Bitmap(ファイル)
+            Assert.Equal(幅, 画像.Width)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' 標準出力への書き出しを取り込む
     ''' </summary>
     Friend Function 標準出力(本体 As Action) As String
