@@ -145,6 +145,9 @@ Public Class F_グループ分け試験
     <Fact>
     Public Sub テキストで表示は2件から選択に応じた文字列をメモ帳へ送ろうとする()
         グループ分けで(Sub(f)
+                          メッセージ応答()
+                          ボタン(f, "Bt_テキストで表示").PerformClick()
+                          Assert.Equal({"テキスト表示するには2件以上のデータが必要です"}, 表示メッセージ)
                           シャッフル(f, "a" & vbLf & "b" & vbLf, 2)
                           Dim s = 結果(f, "シャッフル")
                           For Each 組 In {("OP_両方", "1," & s(0) & vbLf & "2," & s(1) & vbLf), ("OP_片方", s(0) & vbLf & s(1) & vbLf)}
