@@ -42,12 +42,11 @@ Public Class F_メニュー試験
     Public Sub リンクはURLを開き右クリックメニューでURLをコピーする()
         実行(Sub()
                  Dim m = メニュー()
-                 Dim リンク = m.GetType().GetMethod("LLab_リンク_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                  ' 右クリックはブラウザを開かない
-                 リンク.Invoke(m, {m.LLab_リンク, New LinkLabelLinkClickedEventArgs(m.LLab_リンク.Links(0), MouseButtons.Right)})
+                 処理呼出(m, "LLab_リンク_LinkClicked", m.LLab_リンク, New LinkLabelLinkClickedEventArgs(m.LLab_リンク.Links(0), MouseButtons.Right))
                  ' 左クリックはブラウザを開こうとする（Mono では開けず例外になる）
                  Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(
-                     Sub() リンク.Invoke(m, {m.LLab_リンク, New LinkLabelLinkClickedEventArgs(m.LLab_リンク.Links(0), MouseButtons.Left)}))
+                     Sub() 処理呼出(m, "LLab_リンク_LinkClicked", m.LLab_リンク, New LinkLabelLinkClickedEventArgs(m.LLab_リンク.Links(0), MouseButtons.Left)))
                  Assert.IsType(Of ComponentModel.Win32Exception)(ex.InnerException)
                  m.TSMI_URLをコピー.PerformClick()
                  Assert.Equal("http://author-blog.example/", Clipboard.GetText())

@@ -4,12 +4,17 @@ Public Class F_順番のみ試験
         Return f.Panel_中央.Controls("Text_元_" & Format(行, "00"))
     End Function
 
+    ' 列（"元" か "シャッフル"）の全ての行
+    Private Shared Function 列一覧(f As F_順番のみ, 列 As String) As String()
+        Return Enumerable.Range(1, f.NumUD_コントロール数.Value - 1).Select(Function(n) f.Panel_中央.Controls("Text_" & 列 & "_" & Format(n, "00")).Text).ToArray()
+    End Function
+
     Private Shared Function 元一覧(f As F_順番のみ) As String()
-        Return Enumerable.Range(1, f.NumUD_コントロール数.Value - 1).Select(Function(n) 元(f, n).Text).ToArray()
+        Return 列一覧(f, "元")
     End Function
 
     Private Shared Function シャッフル一覧(f As F_順番のみ) As String()
-        Return Enumerable.Range(1, f.NumUD_コントロール数.Value - 1).Select(Function(n) f.Panel_中央.Controls("Text_シャッフル_" & Format(n, "00")).Text).ToArray()
+        Return 列一覧(f, "シャッフル")
     End Function
 
     ' 最後の空行へ1件ずつ入力する

@@ -1,7 +1,5 @@
 Public Class F_登録一覧から入力試験
 
-    Private Const 色と数 As String = "True,色,テキスト（日本語使用可）" & vbCrLf & "True,数,数値（整数のみ）" & vbCrLf &
-        "False,条件項目3," & vbCrLf & "False,条件項目4," & vbCrLf & "False,条件項目5," & vbCrLf
     Private Const 果物 As String = "りんご,赤,3,,," & vbCrLf & "いちご,赤,8,,," & vbCrLf & "みかん,橙,5,,," & vbCrLf
 
     Private Shared Function 名称一覧(g As F_登録一覧から入力) As String()

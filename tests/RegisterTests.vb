@@ -1,8 +1,5 @@
 Public Class F_登録試験
 
-    Private Const 色と数 As String = "True,色,テキスト（日本語使用可）" & vbCrLf & "True,数,数値（整数のみ）" & vbCrLf &
-        "False,条件項目3," & vbCrLf & "False,条件項目4," & vbCrLf & "False,条件項目5," & vbCrLf
-
     Private Shared Function 行一覧(f As F_登録) As String()
         Return f.DGV_登録済み一覧.Rows.Cast(Of DataGridViewRow).Select(
             Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)))).ToArray()

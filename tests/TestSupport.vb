@@ -10,6 +10,11 @@ Friend Module 試験補助
     Private ReadOnly 応答待ち As New List(Of Timer)
     ' 表示されたメッセージの本文
     Friend ReadOnly 表示メッセージ As New List(Of String)
+    ' 非公開のメンバーを探す
+    Private Const 非公開 = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+    ' 条件項目1は文字（色）、2は整数（数）の条件設定
+    Friend Const 色と数 As String = "True,色,テキスト（日本語使用可）" & vbCrLf & "True,数,数値（整数のみ）" & vbCrLf &
+        "False,条件項目3," & vbCrLf & "False,条件項目4," & vbCrLf & "False,条件項目5," & vbCrLf
 
     ''' <summary>
     ''' データを新しい一時フォルダへ向け、本体を STA スレッドで実行する
@@ -75,7 +80,7 @@ Friend Module 試験補助
     Friend Sub メッセージ応答(Optional 答え As DialogResult = DialogResult.OK)
         応答(Of Form)("MessageBoxForm",
             Sub(f)
-                表示メッセージ.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                表示メッセージ.Add(f.GetType().GetField("msgbox_text", 非公開).GetValue(f))
                 f.DialogResult = 答え
             End Sub)
     End Sub
@@ -86,7 +91,7 @@ Friend Module 試験補助
     Friend Sub 保存応答(ファイル As String)
         応答(Of Form)("DialogForm",
             Sub(f)
-                Dim 項目 = Function(名前 As String) GetType(FileDialog).GetField(名前, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(SaveFD)
+                Dim 項目 = Function(名前 As String) GetType(FileDialog).GetField(名前, 非公開).GetValue(SaveFD)
                 CType(項目("fileNameComboBox"), ComboBox).Text = ファイル
                 CType(項目("openSaveButton"), Button).PerformClick()
             End Sub)
@@ -107,7 +112,7 @@ Friend Module 試験補助
     ''' 非公開のイベント処理を呼ぶ
     ''' </summary>
     Friend Sub 処理呼出(画面 As Form, 名前 As String, ParamArray 引数() As Object)
-        画面.GetType().GetMethod(名前, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(画面, 引数)
+        画面.GetType().GetMethod(名前, 非公開).Invoke(画面, 引数)
     End Sub
 
     ''' <summary>
