@@ -100,11 +100,10 @@ Public Class Worksheet
     ''' </summary>
     Friend Sub WriteUsedRows(Out As System.IO.TextWriter)
         If Cells.Count = 0 Then Exit Sub
-        Dim Rows = Cells.Keys.Select(Function(c) c.Row).ToList()
-        Dim Cols = Cells.Keys.Select(Function(c) c.Col).ToList()
-        For Row As Integer = Rows.Min() To Rows.Max()
+        Dim FirstCol = Cells.Keys.Min(Function(c) c.Col), LastCol = Cells.Keys.Max(Function(c) c.Col)
+        For Row As Integer = Cells.Keys.Min(Function(c) c.Row) To Cells.Keys.Max(Function(c) c.Row)
             Dim Line As New List(Of String)
-            For Col As Integer = Cols.Min() To Cols.Max()
+            For Col As Integer = FirstCol To LastCol
                 Dim Value As Object = Nothing
                 Cells.TryGetValue((Row, Col), Value)
                 Line.Add(If(Value Is Nothing, "", Value.ToString()))
