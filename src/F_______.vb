@@ -375,12 +375,12 @@ Public Class F_グループ分け
         If MyFilePath <> "" Then
             With Panel_結果
                 'パネルの実際のサイズを取得する
-                I = .VerticalScroll.Maximum
+                I = .DisplayRectangle.Height
                 Dbl1 = Me.Height
                 ' While docked Fill, the panel is held to the client area, so Height could not be
                 ' set to the full scroll height.
                 .Dock = DockStyle.None ' Fillは使用不可
-                ' Uses the scroll maximum so rows scrolled out of view are also drawn.
+                ' Uses the whole scroll area so rows scrolled out of view are also drawn.
                 .Height = I
                 .Top = 0 ' 描画されていない部分を左上に表示
                 .Left = 0

@@ -10,8 +10,8 @@ Module M_共通動作
             .RestoreDirectory = True
             .Filter = "JPEGファイル(*.jpg)|*.jpg|PNGファイル(*.png)|*.png|GIFファイル(*.gif)|*.gif"
             .Filter = .Filter + "|BMPファイル(*.bmp)|*.bmp"
-            ' MyFilePath changes only when the user confirms; on cancel it keeps its previous
-            ' value.
+            ' MyFilePath is set only when the user confirms; on cancel it is left empty.
+            MyFilePath = ""
             If .ShowDialog() = DialogResult.OK Then MyFilePath = .FileName
         End With
         SaveFD.Dispose()

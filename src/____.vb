@@ -410,7 +410,7 @@ Public Class F_順番のみ
 
             ' パネル領域を含めた全体の表示を取得するため、
             ' パネルのスクロールエリアの高さを算出する
-            I = ctl.VerticalScroll.Maximum
+            I = ctl.DisplayRectangle.Height
             Dbl1 = Me.Height
 
             ' 大きさを設定してキャプチャ処理実行

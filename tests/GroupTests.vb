@@ -176,9 +176,9 @@ Public Class F_グループ分け試験
     <Fact>
     Public Sub 画像として取得は結果のパネルを画像に保存して開こうとする()
         グループ分けで(Sub(f)
-                          シャッフル(f, "a" & vbLf & "b" & vbLf, 2)
+                          シャッフル(f, String.Join(vbLf, "abcde".Select(Function(c) c.ToString())) & vbLf, 2)
                           ' ドッキングを外したパネルの幅（デザイナーの幅）の画像になる
-                          画像として取得を確かめる(f, 405)
+                          画像として取得を確かめる(f, f.Panel_結果, 405)
                       End Sub)
     End Sub
 

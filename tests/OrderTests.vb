@@ -150,11 +150,16 @@ Public Class F_順番のみ試験
     End Sub
 
     <Fact>
-    Public Sub 画像として取得はパネルを画像に保存して開こうとする()
+    Public Sub 画像として取得はパネルの全ての行を画像に保存して開こうとし取消では何もしない()
         順番のみで(Sub(f)
-                      入力(f, "a", "b")
+                      入力(f, "a", "b", "c", "d")
                       ' ドッキングを外したパネルの幅（デザイナーの幅）の画像になる
-                      画像として取得を確かめる(f, 464)
+                      Dim ファイル = 画像として取得を確かめる(f, f.Panel_中央, 464)
+                      ' 取消では前の画像に保存し直さない
+                      File.Delete(ファイル)
+                      保存応答(Nothing)
+                      ボタン(f, "Bt_キャプチャ").PerformClick()
+                      Assert.False(File.Exists(ファイル))
                   End Sub)
     End Sub
 

@@ -86,12 +86,16 @@ Friend Module 試験補助
     End Sub
 
     ''' <summary>
-    ''' 次の保存ダイアログでファイル名を入れて保存を押す
+    ''' 次の保存ダイアログでファイル名を入れて保存を押す（ファイルが無ければ取消を押す）
     ''' </summary>
     Friend Sub 保存応答(ファイル As String)
         応答(Of Form)("DialogForm",
             Sub(f)
                 Dim 項目 = Function(名前 As String) GetType(FileDialog).GetField(名前, 非公開).GetValue(SaveFD)
+                If ファイル Is Nothing Then
+                    CType(項目("cancelButton"), Button).PerformClick()
+                    Exit Sub
+                End If
                 CType(項目("fileNameComboBox"), ComboBox).Text = ファイル
                 CType(項目("openSaveButton"), Button).PerformClick()
             End Sub)
@@ -135,16 +139,20 @@ Friend Module 試験補助
     End Function
 
     ''' <summary>
-    ''' 画像として取得で保存した画像の幅を確かめる（開くのは別のプログラムで、Mono では開けない）
+    ''' 画像として取得で保存した画像の幅と、パネルの全ての行が入る高さを確かめる
+    ''' （開くのは別のプログラムで、Mono では開けない）。保存したファイルを返す
     ''' </summary>
-    Friend Sub 画像として取得を確かめる(画面 As Form, 幅 As Integer)
+    Friend Function 画像として取得を確かめる(画面 As Form, パネル As Panel, 幅 As Integer) As String
         Dim ファイル = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".png")
+        Dim 最下行 = パネル.Controls.OfType(Of TextBox).Max(Function(c) c.Bottom)
         保存応答(ファイル)
         Assert.IsType(Of ComponentModel.Win32Exception)(Record.Exception(Sub() ボタン(画面, "Bt_キャプチャ").PerformClick()))
         Using 画像 As New Bitmap(ファイル)
             Assert.Equal(幅, 画像.Width)
+            Assert.InRange(画像.Height, 最下行, Integer.MaxValue)
         End Using
-    End Sub
+        Return ファイル
+    End Function
 
     ''' <summary>
     ''' 標準出力への書き出しを取り込む
