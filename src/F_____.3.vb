@@ -10,6 +10,8 @@ Public Class F_表示選択
             OP_両方.Text = "元データとシャッフル後"
             OP_片方.Text = "シャッフル後のみ"
         End If
+        ' The flag holds for this call only: the next caller sets it again if it needs it.
+        Str2 = ""
 
         M_変数.EndFG = False
 

@@ -150,6 +150,25 @@ Public Class F_順番のみ試験
     End Sub
 
     <Fact>
+    Public Sub 表示選択はグループ分けで開いた後も順番のみの選択肢を見せる()
+        Dim 見出し As New List(Of String)
+        Dim 表示選択を開く As Action(Of Form) =
+            Sub(f)
+                応答(Of F_表示選択)("F_表示選択",
+                    Sub(g)
+                        見出し.Add(g.OP_両方.Text)
+                        g.Close()
+                    End Sub)
+                ボタン(f, "Bt_Excelで表示").PerformClick()
+            End Sub
+        実行(Sub()
+                 メニューから開く(Of F_グループ分け)("Bt_グループ分け", 表示選択を開く)
+                 メニューから開く(Of F_順番のみ)("Bt_入れ替えのみ", 表示選択を開く)
+             End Sub)
+        Assert.Equal({"グループ名と対象", "元データとシャッフル後"}, 見出し)
+    End Sub
+
+    <Fact>
     Public Sub 画像として取得はパネルの全ての行を画像に保存して開こうとし取消では何もしない()
         順番のみで(Sub(f)
                       入力(f, "a", "b", "c", "d")
