@@ -134,6 +134,8 @@ Public Class F_グループ名一括変換
                 Ctrl1 = Panel_中央.Controls.Item("Text_新規_" & Format(N00 + 1, "00"))
                 Ctrl1.Text = Groups(N00)
             Next N00
+            ' 展開の結果は使ったので、決定せずに閉じた時に名前を返さない
+            EndFG = False
         End If
 
     End Sub

@@ -95,6 +95,8 @@ Public Class F_グループ分け試験
                                   g.Close()
                               End Sub)
                           ボタン(f, "Bt_一括変換").PerformClick()
+                          ' 決定せずに閉じたのでグループ名は変わらない
+                          Assert.Equal({"1", "2"}, 結果(f, "グループ"))
                           Assert.Equal({"青,黄,緑"}, File.ReadAllLines(GroupFile, Text.Encoding.Default).Where(Function(s) s <> ""))
                       End Sub, グループ:="赤,白" & vbCrLf & "青,黄,緑" & vbCrLf)
     End Sub
