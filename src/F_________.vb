@@ -121,6 +121,8 @@ Public Class F_登録一覧から入力
 
         '名称にしたがい、データを抜き出す
         For I = 0 To UBound(Register)
+            '未入力のときは抜ける
+            If Register(I) = "" Then Exit For
 
             ' Slot 0 is the name test and slots 1 to 5 are the conditions. A slot is read only
             ' when its combo has a non-blank choice.
@@ -139,7 +141,8 @@ Public Class F_登録一覧から入力
                 If Combo1.SelectedIndex > 0 Then
                     If Text1.Visible Then _
                         FlgBox(I2) = TextConditionJudge(TempBox2(I2), Text1.Text, Combo1.Text)
-                    If NumUD1.Visible Then _
+                    ' 空欄の数値はどの条件も満たさない
+                    If NumUD1.Visible And TempBox2(I2) <> "" Then _
                         FlgBox(I2) = NumericConditionJudge(CDbl(TempBox2(I2)), CDbl(NumUD1.Value), Combo1.Text)
                 End If
 
@@ -196,6 +199,8 @@ Public Class F_登録一覧から入力
         '一覧をクリアしてから上記のデータに入れ替える
         DGV_登録済み一覧.Rows.Clear()
         For I = 0 To UBound(TempBox)
+            '未入力のときは抜ける
+            If TempBox(I) = "" Then Exit For
             TempBox2 = Split(TempBox(I), ",")
             With DGV_登録済み一覧
                 .Rows.Add()

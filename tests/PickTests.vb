@@ -7,8 +7,11 @@ Public Class F_登録一覧から入力試験
     End Function
 
     ' 順番のみの画面から開いて操作する
-    Private Shared Sub 登録一覧で(操作 As Action(Of F_登録一覧から入力), Optional 後で As Action(Of F_順番のみ) = Nothing)
-        実行(Sub() メニューから開く(Of F_順番のみ)("Bt_入れ替えのみ",
+    Private Shared Sub 登録一覧で(操作 As Action(Of F_登録一覧から入力), Optional 後で As Action(Of F_順番のみ) = Nothing,
+                                Optional 登録 As String = 果物, Optional 先に As Action = Nothing)
+        実行(Sub()
+                 先に?.Invoke()
+                 メニューから開く(Of F_順番のみ)("Bt_入れ替えのみ",
                  Sub(f)
                      応答(Of F_登録一覧から入力)("F_登録一覧から入力",
                          Sub(g)
@@ -17,7 +20,8 @@ Public Class F_登録一覧から入力試験
                          End Sub)
                      ボタン(f, "Bt_登録値から").PerformClick()
                      後で?.Invoke(f)
-                 End Sub), 果物, 色と数)
+                 End Sub)
+             End Sub, 登録, 色と数)
     End Sub
 
     <Fact>
@@ -46,7 +50,7 @@ Public Class F_登録一覧から入力試験
                       Assert.Equal({"りんご", "いちご", "みかん"}, 名称一覧(g))
                       g.OP_OR.Checked = True
                       g.Bt_抜き出し.PerformClick()
-                      Assert.Empty(名称一覧(g).Where(Function(s) s <> ""))
+                      Assert.Empty(名称一覧(g))
                       g.Bt_クリア.PerformClick()
                       g.Combo_条件項目1.Text = "に一致する"
                       g.Text_条件項目1.Text = "赤"
@@ -58,6 +62,23 @@ Public Class F_登録一覧から入力試験
                       g.Bt_抜き出し.PerformClick()
                       Assert.Equal({"りんご"}, 名称一覧(g))
                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub 登録の削除の後も条件項目で抜出でき数値が空欄の登録は数値の条件を満たさない()
+        登録一覧で(Sub(g)
+                      g.Combo_条件項目2.Text = "以上"
+                      g.NumUD_条件項目2.Value = 0
+                      g.Bt_抜き出し.PerformClick()
+                      Assert.Equal({"りんご"}, 名称一覧(g))
+                  End Sub,
+                  登録:="りんご,赤,3,,," & vbCrLf & "いちご,赤,,,," & vbCrLf & "みかん,橙,5,,," & vbCrLf,
+                  先に:=Sub() メニューから開く(Of F_登録)("Bt_登録",
+                             Sub(f)
+                                 f.DGV_登録済み一覧.Rows(2).Selected = True
+                                 メッセージ応答(DialogResult.Yes)
+                                 ボタン(f, "Bt_削除").PerformClick()
+                             End Sub))
     End Sub
 
     <Fact>
