@@ -84,14 +84,24 @@ Public Class F_登録
 				' →条件項目設定前にデータが無ければ対象がテキストでも条件を満たしている場合のみ登録可
 				' ※数値項目の範囲変更に関しては条件項目の設定をやり直すと範囲外だった事は気にしない
 				If Types(I) <> "" And Types(I) Like "テキスト*" And TempBox(2) Like "数値*" Then
-					' Only grid cells are blanked in this pass.
+					' The grid cells and the same fields of Register and the file are blanked.
 					If DGV_登録済み一覧.Rows.Count > 0 Then
 						' 総当たりで満たない対象をクリア
 						For J = 0 To Me.DGV_登録済み一覧.Rows.Count - 1
 							If IsNumeric(DGV_登録済み一覧.Rows(J).Cells(I + 1).Value) = False Then
 								DGV_登録済み一覧.Rows(J).Cells(I + 1).Value = ""
+								' データも同じ項目をクリア
+								TempBox2 = Split(Register(J), ",")
+								TempBox2(I + 1) = ""
+								Register(J) = Join(TempBox2, ",")
 							End If
 						Next J
+						' ファイルの書き換え
+						Using Pen As New StreamWriter(TourokuFile, False, Encoding.Default)
+							For J = 0 To UBound(Register)
+								Pen.WriteLine(Register(J))
+							Next J
+						End Using
 					End If
 				End If
 			Next

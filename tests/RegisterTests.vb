@@ -126,6 +126,7 @@ Public Class F_登録試験
                   Assert.False(f.Text_条件項目1.Visible)
                   Assert.Equal(1, f.NumUD_条件項目2.DecimalPlaces)
                   Assert.Equal({"りんご,,3,,,", "ばなな,12,5,,,"}, 行一覧(f))
+                  Assert.Equal({"りんご,,3,,,", "ばなな,12,5,,,"}, ファイル行())
               End Sub, "りんご,赤,3,,," & vbCrLf & "ばなな,12,5,,," & vbCrLf)
     End Sub
 
