@@ -64,7 +64,7 @@ Public Class F_順番のみ
                             ' If the running Y has gone negative, rebase it on the Top of the last
                             ' remaining row.
                             If PosY < 0 Then
-                                TextB(2) = DirectCast(Panel_中央.Controls("Text_元_" & NumUD_コントロール数.Value - 1), TextBox)
+                                TextB(2) = DirectCast(Panel_中央.Controls("Text_元_" & Format(NumUD_コントロール数.Value - 1, "00")), TextBox)
                                 PosY = TextB(2).Top + 35
                             End If
 

@@ -51,6 +51,21 @@ Public Class F_順番のみ試験
     End Sub
 
     <Fact>
+    Public Sub スクロールした後に空にしても空行を詰める()
+        順番のみで(Sub(f)
+                      入力(f, Enumerable.Range(1, 12).Select(Function(n) CStr(n)).ToArray())
+                      ' 最後の行までスクロールしてから行を足すと、位置はスクロール後の座標で求まる
+                      f.Panel_中央.AutoScrollPosition = New Point(0, 10000)
+                      入力(f, "13")
+                      For n = 2 To 12
+                          元(f, n).Text = ""
+                      Next
+                      元(f, 13).Text = ""
+                      Assert.Equal({"1", ""}, 元一覧(f))
+                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub 一括指定は行を1行1件で見せ編集した行を反映し空なら注意する()
         順番のみで(Sub(f)
                       入力(f, "a", "b")
