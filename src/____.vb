@@ -157,6 +157,8 @@ Public Class F_順番のみ
                 ' Each line written into the last row fires Text_元_TextChanged, which appends the
                 ' next row before the following pass looks it up.
                 Text1.Text = TempBox(Cnt)
+                ' 空の行は書いても行が増えないので、途中の空行はここで次の行を作る
+                If TempBox(Cnt) = "" And Cnt < UBound(TempBox) Then Call MakeAndAddControlForPanel()
             Next
 
             ' フォーカスを設定

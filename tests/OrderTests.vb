@@ -82,6 +82,14 @@ Public Class F_順番のみ試験
                       ボタン(f, "Bt_一括指定").PerformClick()
                       Assert.Equal({"反映させるデータを登録してください"}, 表示メッセージ)
                       Assert.Equal({"x", "y", "z", ""}, 元一覧(f))
+                      ' 途中の空行も1行になる
+                      応答(Of F_一括入力)("F_一括入力",
+                          Sub(g)
+                              g.RT_入力.Text = "x" & vbLf & vbLf & "z"
+                              g.Bt_反映.PerformClick()
+                          End Sub)
+                      ボタン(f, "Bt_一括指定").PerformClick()
+                      Assert.Equal({"x", "", "z", ""}, 元一覧(f))
                   End Sub)
     End Sub
 
