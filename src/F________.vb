@@ -89,6 +89,8 @@ Public Class F_グループ名履歴
 
         M_変数.I = LV_一覧.SelectedItems(0).Index
 
+        ' 展開出来ない時に一覧を失わないよう、今の内容を残しておく
+        Dim wGroups = Groups
         ReDim Groups(0)
 
         M_変数.J = 0
@@ -104,6 +106,7 @@ Public Class F_グループ名履歴
         Next
 
         If M_変数.J = 0 Then
+            Groups = wGroups
             MsgBox("展開出来る内容が存在しません", MsgBoxStyle.Exclamation, "【注意】")
             LV_一覧.Select()
             Exit Sub

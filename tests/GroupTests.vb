@@ -83,6 +83,11 @@ Public Class F_グループ分け試験
                                   応答(Of F_グループ名履歴)("F_グループ名履歴",
                                       Sub(h)
                                           Assert.Equal({"赤", "青"}, h.LV_一覧.Items.Cast(Of ListViewItem).Take(2).Select(Function(i) i.Text))
+                                          ' 空の行は展開できず、一覧はそのまま削除に使える
+                                          h.LV_一覧.Items(2).Selected = True
+                                          メッセージ応答()
+                                          h.Bt_展開.PerformClick()
+                                          Assert.Equal({"展開出来る内容が存在しません"}, 表示メッセージ)
                                           h.LV_一覧.Items(0).Selected = True
                                           メッセージ応答(DialogResult.Yes)
                                           h.Bt_削除.PerformClick()
