@@ -79,6 +79,8 @@ Public Class F_登録
 				Lab1.Text = CStr(TempBox(1))
 				ToolTip_説明.SetToolTip(Lab1, CStr(TempBox(1)))
 				CtrlDispChange(I + 1, CStr(TempBox(2)))
+				' 表示しない項目は、読み込み時と同じく見出しも隠す
+				Lab1.Visible = CBool(TempBox(0))
 
 				' 条件項目設定の結果、条件を満たさないデータは以降使用不可とする
 				' →条件項目設定前にデータが無ければ対象がテキストでも条件を満たしている場合のみ登録可

@@ -123,6 +123,8 @@ Public Class F_登録試験
                                File.ReadAllLines(JoukenFile, Text.Encoding.Default))
                   Assert.Equal({"量", "量"}, {f.Lab_条件項目2.Text, f.DGV_登録済み一覧.Columns(2).HeaderText})
                   Assert.True(f.NumUD_条件項目1.Visible)
+                  ' 表示しない項目は見出しも出さない
+                  Assert.False(f.Lab_条件項目3.Visible)
                   Assert.False(f.Text_条件項目1.Visible)
                   Assert.Equal(1, f.NumUD_条件項目2.DecimalPlaces)
                   Assert.Equal({"りんご,,3,,,", "ばなな,12,5,,,"}, 行一覧(f))
