@@ -261,12 +261,13 @@ Public Class F_グループ分け
                     Str2 &= Text2.Text & vbLf
                 End If
             Next
-            Call Shell("notepad.exe", AppWinStyle.NormalFocus)
-            Call AppActivate("無題 - メモ帳")
-            ' Keys go to whichever window has focus after activating the Notepad window by its
-            ' title. For SendKeys, characters such as + ^ % ~ ( ) { } are key codes rather than
-            ' literal text.
-            Call SendKeys.Send(Str2)
+            I = Shell("notepad.exe", AppWinStyle.NormalFocus)
+            ' Notepad is activated by its process once its window is ready, whatever its title.
+            Call System.Diagnostics.Process.GetProcessById(I).WaitForInputIdle()
+            Call AppActivate(I)
+            ' Wrapping SendKeys special characters in braces sends them literally, so "a+b"
+            ' becomes "a{+}b".
+            Call SendKeys.Send(System.Text.RegularExpressions.Regex.Replace(Str2, "[+^%~(){}\[\]]", "{$0}"))
         End If
 
     End Sub

@@ -306,10 +306,10 @@ Public Class F_順番のみ
                 If Str1 = "片方" Then Str2 &= Text2.Text & vbLf
             Next
 
-            Shell("notepad.exe", vbNormalFocus)
-            ' Notepad is found by its window title, so this works only while the new window
-            ' carries exactly this title.
-            AppActivate("無題 - メモ帳")
+            I = Shell("notepad.exe", vbNormalFocus)
+            ' Notepad is activated by its process once its window is ready, whatever its title.
+            System.Diagnostics.Process.GetProcessById(I).WaitForInputIdle()
+            AppActivate(I)
             ' Wrapping SendKeys special characters in braces sends them literally, so "a+b"
             ' becomes "a{+}b".
             System.Windows.Forms.SendKeys.Send(System.Text.RegularExpressions.Regex.Replace(Str2, "[+^%~(){}\[\]]", "{$0}"))
