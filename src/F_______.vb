@@ -300,6 +300,9 @@ Public Class F_グループ分け
             On Error GoTo 0
             Exit Sub
         End If
+        '確認のために起動したExcelは終了して解放する
+        xlApp.Quit()
+        Call Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
 
         '===============================================================================
         '   指定出力

@@ -352,6 +352,10 @@ Public Class F_順番のみ
             Exit Sub
         End If
 
+        ' 確認のために起動したExcelは終了して解放する
+        xlApp.Quit()
+        Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+
         F_表示選択.ShowDialog()
 
         If EndFG Then

@@ -18,6 +18,13 @@ Public Class Application
     Public ReadOnly Property Workbooks As New Workbooks
 
     ''' <summary>
+    ''' 終了する（開いているブックを閉じる）
+    ''' </summary>
+    Public Sub Quit()
+        Workbooks.Items.Clear()
+    End Sub
+
+    ''' <summary>
     ''' True で各ブックを表示する（1枚目のシートを標準出力へ書き出す）
     ''' </summary>
     Public WriteOnly Property Visible As Boolean
