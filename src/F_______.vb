@@ -189,6 +189,8 @@ Public Class F_グループ分け
         '   戻り値セット
         '===============================================================================
         If EndFG = True Then
+            ' 最終行に改行が無ければ、追加する名称とつながらないよう改行を付ける
+            If Text_対象一覧.Text <> "" And Not Text_対象一覧.Text.EndsWith(vbLf) Then Text_対象一覧.Text &= vbCrLf
             For N = 0 To UBound(TempBox)
                 ' Each entry ends with a line break, and shuffling drops one trailing empty line.
                 Text_対象一覧.Text &= TempBox(N) & vbCrLf
@@ -528,6 +530,7 @@ Public Class F_グループ分け
             Ctrl1 = Panel_結果.Controls.Item(I - 1)
             If Ctrl1.Name <> "Panel_結果下部" Then
                 Panel_結果.Controls.Remove(Ctrl1)
+                Ctrl1.Dispose()
             End If
             I = I - 1
         Loop

@@ -532,6 +532,8 @@ Public Class F_順番のみ
                 .Controls.Remove(TextB(0))
                 .Controls.Remove(TextB(1))
             End With
+            TextB(0).Dispose()
+            TextB(1).Dispose()
 
         Next
 
