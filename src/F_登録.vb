@@ -8,7 +8,6 @@ Public Class F_登録
 	' ------------------------------------------------------------------
 	Private Sub F_登録_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 		Dim I = 0, J As Integer
-		Dim wDGV As DataGridView
 
 		' 登録済み一覧に登録されているものを表示
 		DGV_登録済み一覧.Rows.Clear()		' 一度すべてクリア
@@ -18,15 +17,13 @@ Public Class F_登録
 			' Field 0 goes to the name column and fields 1 to 5 go to the condition columns in
 			' order.
 			TempBox = Split(Register(I), ",")
-			wDGV = DGV_登録済み一覧
-			With wDGV
+			With DGV_登録済み一覧
 				.Rows.Add()
 				M_変数.I = .Rows.Count - 1
 				For J = 0 To UBound(TempBox)
 					.Rows(M_変数.I).Cells(J).Value = TempBox(J)
 				Next
 			End With
-			wDGV = Nothing
 		Next
 
 		' 条件項目(Lab_条件項目x / Txt_条件項目x /　NunUD_条件項目x )の非表示
@@ -324,7 +321,7 @@ Public Class F_登録
 	' 登録済み一覧をクリックした時
 	' ------------------------------------------------------------------
 	Private Sub DGV_登録済み一覧_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DGV_登録済み一覧.CellMouseClick
-		Dim wDGV As DataGridViewRow
+		Dim wRow As DataGridViewRow
 		Text_名称.Text = ""
 		For J As Integer = 1 To 5
 			SetCtrl(J)
@@ -335,16 +332,15 @@ Public Class F_登録
 		If DGV_登録済み一覧.SelectedRows.Count = 0 Then Exit Sub
 
 		I = DGV_登録済み一覧.SelectedRows(0).Index
-		wDGV = DGV_登録済み一覧.Rows(I)
-		Text_名称.Text = CStr(wDGV.Cells(0).Value)
+		wRow = DGV_登録済み一覧.Rows(I)
+		Text_名称.Text = CStr(wRow.Cells(0).Value)
 		For J As Integer = 1 To 5
 			SetCtrl(J)
-			If CStr(wDGV.Cells(J).Value) <> "" Then
-				If Text1.Visible Then Text1.Text = CStr(wDGV.Cells(J).Value)
-				If NumUD1.Visible Then NumUD1.Value = CDec(wDGV.Cells(J).Value)
+			If CStr(wRow.Cells(J).Value) <> "" Then
+				If Text1.Visible Then Text1.Text = CStr(wRow.Cells(J).Value)
+				If NumUD1.Visible Then NumUD1.Value = CDec(wRow.Cells(J).Value)
 			End If
 		Next J
-		wDGV = Nothing
 	End Sub
 
 	' ------------------------------------------------------------------
@@ -385,30 +381,26 @@ Public Class F_登録
 		' テキストボックス項目
 		If CtrlType Like "テキスト*" Then
 			Text1.Visible = True
-			Dim w = Text1
 			' Any other text type leaves ImeMode as it was.
 			If CtrlType = "テキスト（日本語使用可）" Then
-				w.ImeMode = ImeMode.Hiragana
+				Text1.ImeMode = ImeMode.Hiragana
 			ElseIf CtrlType = "テキスト（英数字のみ）" Then
-				w.ImeMode = ImeMode.Disable
+				Text1.ImeMode = ImeMode.Disable
 			End If
-			w = Nothing
 			' 数値入力項目
 		ElseIf CtrlType Like "数値*" Then
 			NumUD1.Visible = True
-			Dim w = NumUD1
 			' Every numeric field is limited to -2000 to 2000. A stored value outside this range
 			' cannot be set into the control when a row is clicked.
-			w.Maximum = 2000
-			w.Minimum = -2000
+			NumUD1.Maximum = 2000
+			NumUD1.Minimum = -2000
 			If CtrlType = "数値（整数のみ）" Then
-				w.DecimalPlaces = 0
-				w.Increment = 1
+				NumUD1.DecimalPlaces = 0
+				NumUD1.Increment = 1
 			ElseIf CtrlType = "数値（小数点込み）" Then
-				w.DecimalPlaces = 1
-				w.Increment = 0.1
+				NumUD1.DecimalPlaces = 1
+				NumUD1.Increment = 0.1
 			End If
-			w = Nothing
 		End If
 	End Sub
 
