@@ -412,31 +412,27 @@ Public Class F_順番のみ
 
         ' An empty path skips the capture.
         If MyFilePath <> "" Then
-            Dim ctl = Panel_中央
-
             ' パネル領域を含めた全体の表示を取得するため、
             ' パネルのスクロールエリアの高さを算出する
-            I = ctl.DisplayRectangle.Height
+            I = Panel_中央.DisplayRectangle.Height
             Dbl1 = Me.Height
 
             ' 大きさを設定してキャプチャ処理実行
-            ctl.Dock = DockStyle.None
-            ctl.Height = I
-            ctl.Top = 0
-            ctl.Left = 0
+            Panel_中央.Dock = DockStyle.None
+            Panel_中央.Height = I
+            Panel_中央.Top = 0
+            Panel_中央.Left = 0
             Me.Height = I + 10
-            BMP = New Bitmap(ctl.Width, Me.Height)
-            ctl.DrawToBitmap(BMP, New Rectangle(0, 0, ctl.Width, Me.Height))
+            BMP = New Bitmap(Panel_中央.Width, Me.Height)
+            Panel_中央.DrawToBitmap(BMP, New Rectangle(0, 0, Panel_中央.Width, Me.Height))
 
             ' 指定した大きさを元に戻す
             Me.Height = Dbl1
-            ctl.Left = 0
-            ' 46 and 291 are the designer Top and Height. 46 is Panel_上's height.
-            ctl.Top = 46
-            ctl.Height = 291
-            ctl.Dock = DockStyle.Fill
-
-            ctl = Nothing
+            Panel_中央.Left = 0
+            ' 291 is the designer Height.
+            Panel_中央.Top = Panel_上.Height
+            Panel_中央.Height = 291
+            Panel_中央.Dock = DockStyle.Fill
 
             ' 保存・後始末
             BMP.Save(MyFilePath)
