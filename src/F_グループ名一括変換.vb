@@ -55,7 +55,7 @@ Public Class F_グループ名一括変換
     '-------------------------------------------------------------------------------
     Private Sub Bt_保存_Click(sender As Object, e As EventArgs) Handles Bt_保存.Click
 
-        'No.2 入力内容の再確認
+        '入力内容の再確認
         Str1 = MsgBox("グループ名を保存します。よろしいですか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "【確認】")
 
         If Str1 = vbNo Then
